@@ -36,6 +36,10 @@ Module Init
     Public Waiting4Dice As Boolean = False
     Public DiceClickBeingProcessed As Boolean = False
     Public StrikeAction As Integer = 0
+    Public Enum StrikeTypes
+        Normal = 0
+        Aggressive = 1
+    End Enum
     Public AllPlayersFinisished As Boolean = False
 
     Public Sub ResetGame()

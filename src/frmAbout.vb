@@ -1,0 +1,14 @@
+Public Class frmAbout
+
+    Private Sub frmAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Text = "About " & My.Application.Info.Title
+        lbl_title.Text = My.Application.Info.Title
+        lbl_version.Text = "Version " & My.Application.Info.Version.ToString
+        lbl_description.Text = My.Application.Info.Description
+    End Sub
+
+    Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
+        Me.Close()
+    End Sub
+
+End Class
