@@ -78,6 +78,12 @@ Partial Public Class MainFrm
 
     End Sub
 
+    Private Sub ExitGameToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitGameToolStripMenuItem.Click
+
+        Me.Close()
+
+    End Sub
+
     Private Sub pb_new_game_MouseEnter(sender As Object, e As EventArgs) Handles pb_new_game.MouseEnter
 
         pb_new_game.Image = graphics.pb_new_game_gotfocus.Image
@@ -90,7 +96,7 @@ Partial Public Class MainFrm
 
     End Sub
 
-    Private Sub pb_cast_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub pb_cast_MouseEnter(sender As Object, e As EventArgs) Handles pb_cast.MouseEnter
         ' No highlight while idle or while a pawn has to be chosen, matching when a click does
         ' nothing.
         If GameStage = "Idle" Then Exit Sub
@@ -100,7 +106,7 @@ Partial Public Class MainFrm
 
     End Sub
 
-    Public Sub pb_cast_Click(sender As Object, e As EventArgs)
+    Public Sub pb_cast_Click(sender As Object, e As EventArgs) Handles pb_cast.Click
         ' Drops clicks that come in while a roll is still being handled.
         If DiceClickBeingProcessed Then Exit Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class MainFrm
 	Inherits System.Windows.Forms.Form
 
-	Private Sub pb_cast_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub pb_cast_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_cast.MouseLeave
 		' The active image is restored only during a game and only while no selection is pending.
 		' Otherwise the image is left as it is.
 		If GameStage <> "Idle" AndAlso Not Waiting4Selection Then
@@ -128,76 +128,76 @@ Partial Public Class MainFrm
 	''' Every square handler passes its own picture as sender, so DoMouseDown can tell which square
 	''' was clicked.
 	''' </summary>
-	Private Sub c1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c1.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c2.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c3.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c4.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c5.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c6.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c7.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c8_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c8.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c9.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c10_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c10.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c11_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c11_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c11.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c12_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c12_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c12.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c13_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c13_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c13.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c14_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c14_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c14.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c15_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c15_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c15.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c16_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c16_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c16.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c17_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c17_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c17.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c18_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c18_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c18.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c19_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c19_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c19.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c20_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c20_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c20.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c21_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c21_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c21.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c22_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c22_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c22.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c23_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c23_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c23.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c24_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c24_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c24.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
 	Private Sub c25_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c25.MouseDown
@@ -206,34 +206,34 @@ Partial Public Class MainFrm
 	Private Sub c26_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c26.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c27_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c27_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c27.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c28_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c28_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c28.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c29_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c29_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c29.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c30_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c30_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c30.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c31_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c31_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c31.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c32_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c32_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c32.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c33_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c33_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c33.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c34_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c34_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c34.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c35_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c35_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c35.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub c36_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub c36_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c36.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
 	Private Sub c37_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles c37.MouseDown
@@ -423,16 +423,16 @@ Partial Public Class MainFrm
 	''' The player pictures use the same routine as the squares. DoMouseDown receives them as
 	''' sender.
 	''' </summary>
-	Private Sub pb_speler1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub pb_speler1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_speler1.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub pb_speler2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub pb_speler2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_speler2.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub pb_speler3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub pb_speler3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_speler3.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
-	Private Sub pb_speler4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub pb_speler4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pb_speler4.MouseDown
 		DoMouseDown(sender, e)
 	End Sub
 

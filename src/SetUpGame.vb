@@ -177,8 +177,9 @@ Public Class SetUpGame
         My.Settings.Save()
         ' The first checked colour in Blue, Red, Green, Yellow order moves first.
         Init.CurrentPlayer = 0
-        ' Hide keeps the form and its control values alive, while Cancel closes it instead.
-        Me.Hide()
+        ' Setting DialogResult ends ShowDialog but keeps the form and its control values alive,
+        ' while Cancel closes it instead.
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class

@@ -3,25 +3,6 @@ Imports App = Snakes_and_Ladders.My
 
 Public Class StartAndSettingsTests
 
-    ''' <summary>Opens the main form the way the program does, through My.Application.</summary>
-    Private Class StartedApplication
-        Inherits App.MyApplication
-
-        Function CreateMainForm() As Form
-            OnCreateMainForm()
-            Return MainForm
-        End Function
-    End Class
-
-    Private Shared Function StartWith(strike As String, blink As String) As Form
-        App.MySettings.Default.StrikeAction = strike
-        App.MySettings.Default.Blink = blink
-        App.MyProject.Forms.MainFrm = Nothing
-        Dim frm As Form = New StartedApplication().CreateMainForm()
-        frm.Show()
-        Return frm
-    End Function
-
     <Fact>
     Public Sub StartOpensMainFrmAndLoadAppliesTheStoredSettings()
         Dim frm As Form = StartWith("1", "0")

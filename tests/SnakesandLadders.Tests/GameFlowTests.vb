@@ -1,0 +1,87 @@
+Imports Snakes_and_Ladders
+
+Public Class GameFlowTests
+
+    <Fact>
+    Public Sub StartGameBuildsThePlayersInColourOrderAndLeavesTheBoardEnabled()
+        StartWith("0", "0")
+        NewGame(True, "yellow", "red Computer", "blue")
+
+        Assert.Equal({"Blue", "Red", "Yellow"}, PlayerSequence.Select(Function(p) p.MyColor))
+        Assert.Equal({"Blue Player", "Red Player", "Yellow Player"}, PlayerSequence.Select(Function(p) p.myAlias))
+        Assert.Equal({"Human", "Computer", "Human"}, PlayerSequence.Select(Function(p) p.MyTypeOfPlayer))
+        Assert.Equal({"pb_speler1", "pb_speler2", "pb_speler3"}, PlayerSequence.Select(Function(p) p.MyBaseLocation))
+        Assert.Equal(1, Init.StrikeAction)
+        Assert.Equal("Bepalen Volgorde", GameStage)
+        Assert.True(GameForm.Enabled)
+        Assert.True(GameForm.pb_speler3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CastingDecidesThePlayingOrderAndATieAtTheTopCastsAgain()
+        StartWith("0", "0")
+        NewGame(False, "blue", "red")
+
+        ClickOn(GameForm.pb_cast)
+        PumpUntil(Function() CurrentPlayer = 1 AndAlso Waiting4Dice)
+        Assert.Equal(CInt(GameForm.Die.Tag), PlayerSequence(0).FirstDiceThrow)
+        Assert.InRange(PlayerSequence(0).FirstDiceThrow, 1, 6)
+
+        GameForm.Die.Tag = PlayerSequence(0).FirstDiceThrow
+        BepalenVolgorde()
+        Assert.Equal("Bepalen Volgorde", GameStage)
+        Assert.Equal(0, CurrentPlayer)
+
+        GameForm.Die.Tag = 2
+        BepalenVolgorde()
+        GameForm.Die.Tag = 5
+        BepalenVolgorde()
+        Assert.Equal("Running", GameStage)
+        Assert.Equal({"Red", "Blue"}, PlayerSequence.Select(Function(p) p.MyColor))
+        Assert.Equal({"pb_speler1", "pb_speler2"}, PlayerSequence.Select(Function(p) p.MyCurrentLocation))
+    End Sub
+
+    <Fact>
+    Public Sub ACastMovesThePawnFromItsBaseAndHandsTheTurnOnUnlessItIsASix()
+        StartWith("0", "0")
+        NewGame(False, "blue", "red")
+        GameStage = "Running"
+
+        ClickOn(GameForm.pb_cast)
+        PumpUntil(Function() Waiting4Dice AndAlso Not DiceClickBeingProcessed)
+        Dim thrown As Integer = GameForm.Die.Tag
+        Dim cell As String = PlayerSequence(0).MyCurrentLocation
+        Assert.NotEqual("pb_speler1", cell)
+        Assert.Equal("pb_speler1", GameForm.Controls(cell).Tag)
+        Assert.Equal(If(thrown = 6, 0, 1), CurrentPlayer)
+
+        CurrentPlayer = 1
+        GameForm.Die.Tag = 6
+        ProcessThisTurn()
+        Assert.Equal("c6", PlayerSequence(1).MyCurrentLocation)
+        Assert.Equal(1, CurrentPlayer)
+        Assert.True(Waiting4Dice)
+    End Sub
+
+    <Fact>
+    Public Sub AComputerPlayerThrowsWithoutAClick()
+        StartWith("0", "0")
+        NewGame(False, "blue", "red Computer")
+        GameStage = "Running"
+        PlayerSequence(0).MyCurrentLocation = "c20"
+
+        GameForm.Die.Tag = 3
+        ProcessThisTurn()
+        PumpUntil(Function() CurrentPlayer = 0 AndAlso Waiting4Dice AndAlso Not GameForm.Timer.Enabled)
+        Assert.Contains(GameForm.lst_log.Items.Cast(Of String), Function(line) line.StartsWith("Red Player throws "))
+        Assert.NotEqual("pb_speler2", PlayerSequence(1).MyCurrentLocation)
+    End Sub
+
+    <Fact>
+    Public Sub ExitGameClosesTheWindowWhenNoGameRuns()
+        Dim frm As Form = StartWith("0", "0")
+        GameForm.ExitGameToolStripMenuItem.PerformClick()
+        Assert.True(frm.IsDisposed)
+    End Sub
+
+End Class
