@@ -51,6 +51,8 @@ Module Init
             ' Each control "c1" to "c96" must sit directly on MainFrm and be a PictureBox;
             ' otherwise TryCast gives Nothing and setting Image throws.
             TryCast(MainFrm.Controls("c" & CustomBox.ToString), System.Windows.Forms.PictureBox).Image = Nothing
+            ' The Tag names the pawn that stood there; cleared so every cell is free in the new game.
+            MainFrm.Controls("c" & CustomBox.ToString).Tag = ""
         Next
         'place crown control back to start position
         Try

@@ -456,16 +456,14 @@ Partial Public Class MainFrm
 
 		peonpb.Visible = Not (peonpb.Visible)   'toggle
 
-		' With a limit of 1 the first tick already ends the blink. The pawn is hidden by the
-		' toggle and shown again in the same tick.
-		If Blinking = 1 Then
+		' The first tick hides the pawn and the second shows it again and ends the blink.
+		If Blinking = 2 Then
 			Blinking = 0
 
 			'And make sure the pawn is visible !!! 
 			tm_blink.Stop()
 			tm_blink.Enabled = False
-			' One toggle leaves the pawn hidden, so without this line it would stay invisible
-			' after the timer stops.
+			' Makes sure the pawn is left visible when the timer stops.
 			peonpb.Visible = True
 
 		End If

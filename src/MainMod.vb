@@ -24,8 +24,8 @@ Module MainMod
                 DiceClickBeingProcessed = False
 
                 ' Die.Tag holds the face just thrown. A 6 leaves CurrentPlayer unchanged, so the
-                ' same player throws again.
-                If MainFrm.Die.Tag = 6 Then
+                ' same player throws again, unless that move took the player to the podium.
+                If MainFrm.Die.Tag = 6 AndAlso Not PlayerSequence(CurrentPlayer).HasFinished Then
                     Log(PlayerSequence(CurrentPlayer).myAlias & " threw 6 and plays again.")
                     ' Waiting4Dice must be True before PerformClick4ComputerPlayer, which does
                     ' nothing while it is False.

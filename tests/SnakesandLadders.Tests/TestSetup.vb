@@ -20,6 +20,7 @@ Friend Module TestGame
         App.MySettings.Default.StrikeAction = strike
         App.MySettings.Default.Blink = blink
         Snakes_and_Ladders.Init.GameStage = "Idle"
+        Snakes_and_Ladders.Init.PlayerSequence = Nothing
         App.MyProject.Forms.MainFrm = Nothing
         Dim frm As Form = New StartedApplication().CreateMainForm()
         frm.Show()
