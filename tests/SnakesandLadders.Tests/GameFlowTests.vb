@@ -56,9 +56,10 @@ Public Class GameFlowTests
         Assert.Equal(If(thrown = 6, 0, 1), CurrentPlayer)
 
         CurrentPlayer = 1
+        PlayerSequence(1).MyCurrentLocation = "c10"
         GameForm.Die.Tag = 6
         ProcessThisTurn()
-        Assert.Equal("c6", PlayerSequence(1).MyCurrentLocation)
+        Assert.Equal("c16", PlayerSequence(1).MyCurrentLocation)
         Assert.Equal(1, CurrentPlayer)
         Assert.True(Waiting4Dice)
     End Sub
