@@ -7,8 +7,4 @@ Public Class frmAbout
         lbl_description.Text = My.Application.Info.Description
     End Sub
 
-    Private Sub btn_ok_Click(sender As Object, e As EventArgs) Handles btn_ok.Click
-        Me.Close()
-    End Sub
-
 End Class

@@ -1,4 +1,5 @@
 Imports Snakes_and_Ladders
+Imports App = Snakes_and_Ladders.My
 
 Public Class GameFlowTests
 
@@ -22,7 +23,7 @@ Public Class GameFlowTests
         StartWith("0", "0")
         NewGame(False, "blue", "red")
 
-        ClickOn(GameForm.pb_cast)
+        RaiseMouse(GameForm.pb_cast, "OnClick")
         PumpUntil(Function() CurrentPlayer = 1 AndAlso Waiting4Dice)
         Assert.Equal(CInt(GameForm.Die.Tag), PlayerSequence(0).FirstDiceThrow)
         Assert.InRange(PlayerSequence(0).FirstDiceThrow, 1, 6)
@@ -47,7 +48,7 @@ Public Class GameFlowTests
         NewGame(False, "blue", "red")
         GameStage = "Running"
 
-        ClickOn(GameForm.pb_cast)
+        RaiseMouse(GameForm.pb_cast, "OnClick")
         PumpUntil(Function() Waiting4Dice AndAlso Not DiceClickBeingProcessed)
         Dim thrown As Integer = GameForm.Die.Tag
         Dim cell As String = PlayerSequence(0).MyCurrentLocation
@@ -76,6 +77,19 @@ Public Class GameFlowTests
         PumpUntil(Function() CurrentPlayer = 0 AndAlso Waiting4Dice AndAlso Not GameForm.Timer.Enabled)
         Assert.Contains(GameForm.lst_log.Items.Cast(Of String), Function(line) line.StartsWith("Red Player throws "))
         Assert.NotEqual("pb_speler2", PlayerSequence(1).MyCurrentLocation)
+    End Sub
+
+    <Fact>
+    Public Sub NewGameAndCastPicturesLightUpUnderTheMouse()
+        StartWith("0", "0")
+        NewGame(False, "blue", "red")
+        Dim graphics = App.MyProject.Forms.graphics
+        RaiseMouse(GameForm.pb_new_game, "OnMouseEnter")
+        Assert.Same(graphics.pb_new_game_gotfocus.Image, GameForm.pb_new_game.Image)
+        RaiseMouse(GameForm.pb_cast, "OnMouseEnter")
+        Assert.Same(graphics.pb_cast_gotfocus.Image, GameForm.pb_cast.Image)
+        RaiseMouse(GameForm.pb_cast, "OnMouseLeave")
+        Assert.Same(graphics.pb_cast_active.Image, GameForm.pb_cast.Image)
     End Sub
 
     <Fact>

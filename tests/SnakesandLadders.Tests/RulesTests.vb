@@ -140,7 +140,7 @@ Public Class RulesTests
         Place(0, "c20")
         CurrentPlayer = 0
         Dim pawn As Control = GameForm.c20
-        ClickOn(GameForm.pb_pawn)
+        RaiseMouse(GameForm.pb_pawn, "OnClick")
         PumpUntil(Function() Not pawn.Visible, 3)
         Assert.False(pawn.Visible)
         PumpUntil(Function() Not GameForm.tm_blink.Enabled, 3)

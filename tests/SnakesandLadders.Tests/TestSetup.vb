@@ -51,9 +51,9 @@ Friend Module TestGame
         GameForm.NewGameToolStripMenuItem.PerformClick()
     End Sub
 
-    ''' <summary>A mouse click on a control that has no PerformClick, such as a PictureBox.</summary>
-    Sub ClickOn(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    ''' <summary>What the mouse does to a control, such as a PictureBox: "OnClick", "OnMouseEnter".</summary>
+    Sub RaiseMouse(c As Control, method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Runs the message loop, so that the game's timers tick, until the condition holds.</summary>
