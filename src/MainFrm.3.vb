@@ -521,9 +521,14 @@ Partial Public Class MainFrm
 			' The file's existence is checked first so that a missing PDF gives a plain message
 			' instead of an exception.
 			If IO.File.Exists(IO.Path.Combine(My.Application.Info.DirectoryPath, "snakes-and-ladders.pdf")) Then
-				' Process.Start opens the PDF with the program associated with PDF files. If that
-				' fails, the error is shown by the Catch below.
-				System.Diagnostics.Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "snakes-and-ladders.pdf"))
+				' Process.Start opens the PDF with the program associated with PDF files. On Unix it is
+				' handed to xdg-open by name: Mono's Process.Start(document) finds xdg-open but does not
+				' start it. If that fails, the error is shown by the Catch below.
+				If Environment.OSVersion.Platform = PlatformID.Unix Then
+					System.Diagnostics.Process.Start("xdg-open", """" & IO.Path.Combine(My.Application.Info.DirectoryPath, "snakes-and-ladders.pdf") & """")
+				Else
+					System.Diagnostics.Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "snakes-and-ladders.pdf"))
+				End If
 			Else
 				MsgBox("PDF file not found", MsgBoxStyle.Information, "Snakes and Ladders says:")
 			End If
