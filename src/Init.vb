@@ -29,7 +29,7 @@ Module Init
     ''' time.
     ''' </summary>
     Public DebugLogFile As String = IO.Path.Combine(LogDir,
-                       "Debugrun_" & Now.Year.ToString() & Now.Month.ToString() & Now.Day.ToString() & Now.Hour.ToString() & Now.Minute.ToString() & Now.Second.ToString() & ".log")
+                       "Debugrun_" & Now.ToString("yyyyMMddHHmmss") & ".log")
     Public CurrentPlayer As Integer = 0
     Public CancelWasPressed As Boolean = False
     Public Waiting4Selection As Boolean = False

@@ -45,6 +45,7 @@ Partial Public Class MainFrm
             Log("Geen selectie gemaakt.")
             CancelWasPressed = False
             'Cancel means Terminate Game
+            GameStage = "Idle"
             Exit Sub
         End If
         'Game starten

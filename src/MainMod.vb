@@ -131,9 +131,11 @@ Module MainMod
         If CurrentPlayer > PlayerSequence.Length - 1 Then
             SortPlaySequence()
             CurrentPlayer = 0
-            ' Reading index 1 requires at least two players.
-            If PlayerSequence(0).FirstDiceThrow = PlayerSequence(1).FirstDiceThrow Then
-                Log(PlayerSequence(0).myAlias & " en " & PlayerSequence(1).myAlias & " both threw " & PlayerSequence(0).FirstDiceThrow & ".")
+            ' With three or more players index 1 follows the colour cycle, not the throw, so any
+            ' later player with the leader's throw is a tie at the top.
+            prev = Array.FindIndex(PlayerSequence, 1, Function(p) p.FirstDiceThrow = PlayerSequence(0).FirstDiceThrow)
+            If prev > 0 Then
+                Log(PlayerSequence(0).myAlias & " en " & PlayerSequence(prev).myAlias & " both threw " & PlayerSequence(0).FirstDiceThrow & ".")
                 Log("Trying again to determine order of play.")
                 SetCurrentPlayerPawnImage()
                 If PlayerSequence(CurrentPlayer).MyTypeOfPlayer = "Computer" Then
@@ -237,7 +239,7 @@ Module MainMod
             MoveFromA2B(db, mydestbox) 'verplaats van cel naar finish
             MainFrm.pb_second.Visible = True
             MainFrm.pb_second.BringToFront()
-            PlayerSequence(CurrentPlayer).EndPosition = 1
+            PlayerSequence(CurrentPlayer).EndPosition = 2
             PlayerSequence(CurrentPlayer).HasFinished = True
             Log(PlayerSequence(CurrentPlayer).myAlias & " reaches second place.")
         ElseIf Not MainFrm.pb_third.Visible Then
@@ -245,7 +247,7 @@ Module MainMod
             MoveFromA2B(db, mydestbox) 'verplaats van cel naar finish
             MainFrm.pb_third.Visible = True
             MainFrm.pb_third.BringToFront()
-            PlayerSequence(CurrentPlayer).EndPosition = 1
+            PlayerSequence(CurrentPlayer).EndPosition = 3
             PlayerSequence(CurrentPlayer).HasFinished = True
             Log(PlayerSequence(CurrentPlayer).myAlias & " reaches third place.")
         Else
@@ -253,7 +255,7 @@ Module MainMod
             MoveFromA2B(db, mydestbox) 'verplaats van cel naar finish
             MainFrm.pb_fourth.Visible = True
             MainFrm.pb_fourth.BringToFront()
-            PlayerSequence(CurrentPlayer).EndPosition = 1
+            PlayerSequence(CurrentPlayer).EndPosition = 4
             PlayerSequence(CurrentPlayer).HasFinished = True
             Log(PlayerSequence(CurrentPlayer).myAlias & " reaches fourth place.")
         End If
@@ -342,6 +344,13 @@ Module MainMod
             mydestbox = TryCast(MainFrm.Controls("c" & (96 - ThrewTooMany).ToString), System.Windows.Forms.PictureBox)
             Log(PlayerSequence(CurrentPlayer).myAlias & " player must count back to Cell " & (96 - ThrewTooMany).ToString)
             KnockOffOrLoseTurn(sourcebox, mydestbox, pb_oude_positie) '(Bron, Bestemming, oude positie
+            ' A lost turn leaves the pawn and its Tag on c96, so it goes back to the cell the turn
+            ' started from, where MyCurrentLocation still points.
+            If sourcebox.Tag = PlayerSequence(CurrentPlayer).MyBaseLocation Then
+                MoveFromA2B(sourcebox, pb_oude_positie)
+                pb_oude_positie.Tag = sourcebox.Tag
+                sourcebox.Tag = ""
+            End If
 
             ' In the snake table, 95 is the only head within 91–95. MyCurrentLocation reads "c95"
             ' only if the count-back move was not blocked.

@@ -14,8 +14,12 @@ Public Class SetUpGame
 
     Private Sub SetUpGame_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' A non-Nothing sequence means Start Game was confirmed before, so the earlier choices are
-        ' shown again. Otherwise every colour defaults to Human.
+        ' shown again over the Human default. Otherwise every colour defaults to Human.
         If Not IsNothing(Init.PlayerSequence) Then
+            cmb_blue.SelectedIndex = 0
+            cmb_green.SelectedIndex = 0
+            cmb_red.SelectedIndex = 0
+            cmb_yellow.SelectedIndex = 0
             VulWaardenIn()
             ' Every value except 0 selects knocking the opponent off.
             Select Case Init.StrikeAction
@@ -113,7 +117,7 @@ Public Class SetUpGame
             Init.PlayerSequence(c).MyCurrentLocation = "pb_speler" & BasePosition.ToString
             Init.PlayerSequence(c).MyBaseLocation = "pb_speler" & BasePosition.ToString
             picCon.Image = graphics.blue_54.Image
-            MainFrm.ToolTip1.SetToolTip(picCon, txt_alias_blue.Text)
+            MainFrm.ToolTip1.SetToolTip(picCon, Init.PlayerSequence(c).myAlias)
             picCon.Visible = True
         End If
         If chk_red.Checked Then
@@ -129,7 +133,7 @@ Public Class SetUpGame
             Init.PlayerSequence(c).MyCurrentLocation = "pb_speler" & BasePosition.ToString
             Init.PlayerSequence(c).MyBaseLocation = "pb_speler" & BasePosition.ToString
             picCon.Image = graphics.red_54.Image
-            MainFrm.ToolTip1.SetToolTip(picCon, txt_alias_red.Text)
+            MainFrm.ToolTip1.SetToolTip(picCon, Init.PlayerSequence(c).myAlias)
             picCon.Visible = True
         End If
         If chk_green.Checked Then
@@ -145,7 +149,7 @@ Public Class SetUpGame
             Init.PlayerSequence(c).MyCurrentLocation = "pb_speler" & BasePosition.ToString
             Init.PlayerSequence(c).MyBaseLocation = "pb_speler" & BasePosition.ToString
             picCon.Image = graphics.green_54.Image
-            MainFrm.ToolTip1.SetToolTip(picCon, txt_alias_green.Text)
+            MainFrm.ToolTip1.SetToolTip(picCon, Init.PlayerSequence(c).myAlias)
             picCon.Visible = True
         End If
         If chk_yellow.Checked Then
@@ -161,7 +165,7 @@ Public Class SetUpGame
             Init.PlayerSequence(c).MyCurrentLocation = "pb_speler" & BasePosition.ToString
             Init.PlayerSequence(c).MyBaseLocation = "pb_speler" & BasePosition.ToString
             picCon.Image = graphics.yellow_54.Image
-            MainFrm.ToolTip1.SetToolTip(picCon, txt_alias_yellow.Text)
+            MainFrm.ToolTip1.SetToolTip(picCon, Init.PlayerSequence(c).myAlias)
             picCon.Visible = True
         End If
         ' StrikeAction is 0 for losing a turn and 1 for knocking off. It is saved as a string so

@@ -16,6 +16,21 @@ Public Class GameFlowTests
         Assert.Equal("Bepalen Volgorde", GameStage)
         Assert.True(GameForm.Enabled)
         Assert.True(GameForm.pb_speler3.Visible)
+
+        App.MyProject.Forms.SetUpGame = Nothing
+        Dim again As SetUpGame = App.MyProject.Forms.SetUpGame
+        AddHandler again.Shown, Sub()
+                                    again.chk_green.Checked = True
+                                    again.btn_ok.PerformClick()
+                                End Sub
+        GameForm.NewGameToolStripMenuItem.PerformClick()
+        Assert.Equal("Human", PlayerSequence.Single(Function(p) p.MyColor = "Green").MyTypeOfPlayer)
+
+        App.MyProject.Forms.SetUpGame = Nothing
+        Dim cancelled As SetUpGame = App.MyProject.Forms.SetUpGame
+        AddHandler cancelled.Shown, Sub() cancelled.btn_cancel.PerformClick()
+        GameForm.NewGameToolStripMenuItem.PerformClick()
+        Assert.Equal("Idle", GameStage)
     End Sub
 
     <Fact>
@@ -40,6 +55,14 @@ Public Class GameFlowTests
         Assert.Equal("Running", GameStage)
         Assert.Equal({"Red", "Blue"}, PlayerSequence.Select(Function(p) p.MyColor))
         Assert.Equal({"pb_speler1", "pb_speler2"}, PlayerSequence.Select(Function(p) p.MyCurrentLocation))
+
+        StartWith("0", "0")
+        NewGame(False, "blue", "red", "green")
+        For Each thrown In {6, 6, 2}
+            GameForm.Die.Tag = thrown
+            BepalenVolgorde()
+        Next
+        Assert.Equal("Bepalen Volgorde", GameStage)
     End Sub
 
     <Fact>

@@ -77,6 +77,12 @@ Public Class RulesTests
         Assert.Equal("pb_speler1", GameForm.c25.Tag)
         Assert.Equal("", GameForm.c29.Tag)
         Assert.Equal("c7", PlayerSequence(1).MyCurrentLocation)
+
+        Place(1, "c94")
+        Move(0, "c93", 5)
+        Assert.Equal("c93", PlayerSequence(0).MyCurrentLocation)
+        Assert.Equal("pb_speler1", GameForm.c93.Tag)
+        Assert.Equal("", GameForm.c96.Tag)
     End Sub
 
     <Fact>
