@@ -12,8 +12,6 @@ Partial Public Class MainFrm
 	End Sub
 
 	Private Sub MainFrm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-		Dim strikreply As String
-
 		KeyPreview = True		'Form will receive Keypresses
 		FormisLoading = True    'Forminit in progress 
 
@@ -21,9 +19,8 @@ Partial Public Class MainFrm
 		' file name.
 		DebugLogFile = IO.Path.Combine(LogDir, "Debugrun_" & Now.Year.ToString & Now.Month.ToString & Now.Day.ToString & Now.Hour.ToString & Now.Minute.ToString & Now.Second.ToString & ".log")
 
-		strikreply = MainMod.NVL(My.Settings.StrikeAction, "0")
 		' CInt throws if the stored StrikeAction text is not a number.
-		StrikeAction = CInt(strikreply)
+		StrikeAction = CInt(MainMod.NVL(My.Settings.StrikeAction, "0"))
 
 		' Only an exact "0" turns blinking off. Any other stored text turns it on.
 		If My.Settings.Blink = "0" Then

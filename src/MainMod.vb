@@ -6,8 +6,6 @@ Module MainMod
     ''' turn.
     ''' </summary>
     Sub ProcessThisTurn()
-        Dim pTicks As Long
-
         ' The timer is disabled again after DoEvents because handlers pumped there may have
         ' re-enabled it. It must stay off while this turn is processed, or a second roll could
         ' start mid-move.
@@ -121,10 +119,7 @@ Module MainMod
     ''' everyone back to throw again from index 0. Ties further down keep their sorted order.
     ''' </summary>
     Sub BepalenVolgorde()
-        Dim PickedStartingPosition As Integer
-        Dim pc As Integer, prev As Integer
-        Dim sb As System.Windows.Forms.PictureBox
-        Dim db As System.Windows.Forms.PictureBox
+        Dim prev As Integer
 
         PlayerSequence(CurrentPlayer).FirstDiceThrow = MainFrm.Die.Tag
         CurrentPlayer = CurrentPlayer + 1
@@ -284,10 +279,8 @@ Module MainMod
     ''' </summary>
     Sub PerformMove()
         Dim sourcebox As System.Windows.Forms.PictureBox
-        Dim destbox As System.Windows.Forms.PictureBox
         Dim intDest As Integer
         Dim InxLast As Integer
-        Dim BoxCheck As String
         Dim fnd As Boolean
 
         If Debugrun Then WriteLog("[PerformMove] start voor " & PlayerSequence(CurrentPlayer).myAlias)
@@ -493,7 +486,6 @@ Module MainMod
     ''' </summary>
     Sub KnockOffOrLoseTurn(ByRef Bron As System.Windows.Forms.PictureBox, ByRef Bestemming As System.Windows.Forms.PictureBox, ByRef pb_oude_positie As System.Windows.Forms.PictureBox, Optional ActionType As String = "Normal")
         Dim DestinationPlayerInx As Integer
-        Dim TagCheck As String
 
         ' A cell's Tag holds the occupant's MyBaseLocation, or "" when the cell is empty. -1 means
         ' no player matched.
@@ -612,10 +604,9 @@ Module MainMod
     End Function
 
     ''' <summary>
-    ''' Returns the index as a string, "-1" when there is no match. Callers convert it implicitly to
-    ''' Integer.
+    ''' Returns the player's index, -1 when there is no match.
     ''' </summary>
-    Function GetPlayerInxbyTag(ByRef Kaartje As String) As String
+    Function GetPlayerInxbyTag(ByRef Kaartje As String) As Integer
         Dim i As Integer
         Dim Antw As Integer
 
@@ -628,7 +619,7 @@ Module MainMod
             End If
         Next
 
-        Return CStr(Antw)
+        Return Antw
 
     End Function
 
@@ -636,21 +627,18 @@ Module MainMod
         Dim xp As Integer
         Dim mymsg As String
         Dim db As System.Windows.Forms.PictureBox
-        Dim TagCheck As String
 
         If GameStage <> "Idle" Then
-            Dim CrLf As String = vbCrLf
-
             db = CType(sender, System.Windows.Forms.PictureBox)
             xp = GetPlayerInxbyTag(db.Tag)
-            mymsg = "Cell " & db.Name & CrLf
+            mymsg = "Cell " & db.Name & vbCrLf
             ' The cell details are shown only on a right-click while Debugrun is True.
             If e.Button = Windows.Forms.MouseButtons.Right And Debugrun = True Then
                 If xp <> -1 Then
-                    mymsg = mymsg & "Owner    :" & GetAliasbyTag(db.Tag) & CrLf
-                    mymsg = mymsg & "Color    :" & PlayerSequence(xp).MyColor & CrLf
-                    mymsg = mymsg & "Location :" & db.Name & CrLf
-                    MsgBox(mymsg, CInt(vbInformation + vbOKOnly), "Cell Info:")
+                    mymsg = mymsg & "Owner    :" & GetAliasbyTag(db.Tag) & vbCrLf
+                    mymsg = mymsg & "Color    :" & PlayerSequence(xp).MyColor & vbCrLf
+                    mymsg = mymsg & "Location :" & db.Name & vbCrLf
+                    MsgBox(mymsg, vbInformation + vbOKOnly, "Cell Info:")
                 Else
                     MsgBox("No Player present on cell " & db.Name)
                 End If
@@ -745,7 +733,6 @@ Module MainMod
             Dim sourcebox As System.Windows.Forms.PictureBox = Bestemming
             Dim destbox As System.Windows.Forms.PictureBox
             Dim DestinationPlayerInx As Integer
-            Dim TagCheck As String
 
             DestinationPlayerInx = GetPlayerInxbyTag(Bestemming.Tag) 'bestemming is huidige locatie tegenstander
 
@@ -926,10 +913,6 @@ Module MainMod
             y1 = MainFrm.pb_temp.Location.Y
             x2 = Bestemming.Location.X
             y2 = Bestemming.Location.Y
-            x1 = MainFrm.pb_temp.Location.X
-            y1 = MainFrm.pb_temp.Location.Y
-            x2 = Bestemming.Location.X
-            y2 = Bestemming.Location.Y
             If y1 = y2 Then
                 'move is in a straight horizontal line
                 slp = 1
@@ -1026,23 +1009,19 @@ Module MainMod
     End Sub
 
     Public Function GetErrorLineNumber(ByRef ex As Exception) As String
-        Dim ret As String
-        Dim stackTrace As New System.Diagnostics.StackTrace(True)
-        stackTrace = New System.Diagnostics.StackTrace(ex, True)
+        Dim stackTrace As New System.Diagnostics.StackTrace(ex, True)
         ' Frame 0 of the exception's trace is the throwing method. The line number is 0 when no
         ' symbol file is available.
-        ret = "Error at Line: " & stackTrace.GetFrame(0).GetFileLineNumber().ToString
-        GetErrorLineNumber = ret
+        Return "Error at Line: " & stackTrace.GetFrame(0).GetFileLineNumber().ToString
     End Function
 
     ''' <summary>
     ''' Returns Txt2 when Txt is Nothing or "", and Txt otherwise.
     ''' </summary>
     Public Function NVL(ByRef Txt As String, ByRef Txt2 As String) As String
-        Dim ret As String = Txt
         If Txt Is Nothing Or Txt = "" Then
-            ret = Txt2
+            Return Txt2
         End If
-        NVL = ret
+        Return Txt
     End Function
 End Module

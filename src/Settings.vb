@@ -27,7 +27,6 @@ Public Class Settings
 
     Private Sub VulWaardenIn()
 
-        Dim Waar As Boolean = True
         Select Case Init.StrikeAction
             ' 0 selects losing the turn; any other value selects knocking the opponent off.
             Case 0
@@ -36,7 +35,7 @@ Public Class Settings
                 rb_hit_opponent.Checked = True
         End Select
         Select Case Init.Blink
-            Case Waar
+            Case True
                 rb_blink_once.Checked = True
             Case Else
                 rb_no_blink.Checked = True
