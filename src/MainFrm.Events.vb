@@ -47,7 +47,7 @@ Partial Public Class MainFrm
 			Exit Sub
 		End If
 
-		DiceClickBeingProcessed = True	 'this prevents the player to spoil the party by doing a throw while game is in Rs_extra_my 
+		DiceClickBeingProcessed = True	 'this prevents the player to spoil the party by doing a throw while this throw is still being processed
 		Randomize()
 		' Rnd returns a value from 0 up to but not including 1, so the floor of 6 * Rnd is 0 to 5
 		' and the throw is 1 to 6. For example, 0.999 gives 5.994, floored to 5, which makes 6.
@@ -61,22 +61,22 @@ Partial Public Class MainFrm
 		Select Case x
 			Case 1
 				Die.Image = graphics.Een.Image
-				die.Tag = 1
+				Die.Tag = 1
 			Case 2
 				Die.Image = graphics.Twee.Image
-				die.Tag = 2
+				Die.Tag = 2
 			Case 3
 				Die.Image = graphics.Drie.Image
-				die.Tag = 3
+				Die.Tag = 3
 			Case 4
 				Die.Image = graphics.Vier.Image
-				die.Tag = 4
+				Die.Tag = 4
 			Case 5
 				Die.Image = graphics.Vijf.Image
-				die.Tag = 5
+				Die.Tag = 5
 			Case 6
 				Die.Image = graphics.Zes.Image
-				die.Tag = 6
+				Die.Tag = 6
 		End Select
 
 		' Cleared before ProcessThisTurn, so any further tick stops at the check at the top of

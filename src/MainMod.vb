@@ -668,10 +668,10 @@ Module MainMod
         Try
             Dim xcoord As Single, ycoord As Single, slp As Single
             Dim addfact As Long
-            Dim SleepSecs As Integer
+            Dim SleepMs As Integer
             Dim x1 As Long, y1 As Long, x2 As Long, y2 As Long
 
-            SleepSecs = 18
+            SleepMs = 18
 
             ' The offset of 20 px shifts the bullet start away from the cell's top-left corner.
             ' The target below uses the same offset.
@@ -702,7 +702,7 @@ Module MainMod
                 For xcoord = x1 To x2 Step addfact * slp
                     MainFrm.pb_bullet.Location = New Point(xcoord, ycoord)
                     Application.DoEvents()
-                    Threading.Thread.Sleep(SleepSecs)
+                    Threading.Thread.Sleep(SleepMs)
                 Next
                 MainFrm.pb_bullet.Left = Bestemming.Left
 
@@ -722,7 +722,7 @@ Module MainMod
                     xcoord = xcoord + (slp * Math.Abs(addfact))
                     MainFrm.pb_bullet.Location = New Point(xcoord, ycoord)
                     Application.DoEvents()
-                    Threading.Thread.Sleep(SleepSecs)
+                    Threading.Thread.Sleep(SleepMs)
                 Next
                 MainFrm.pb_bullet.Left = Bestemming.Left
                 MainFrm.pb_bullet.Top = Bestemming.Top
@@ -893,8 +893,8 @@ Module MainMod
 
             Dim xcoord As Single, ycoord As Single, slp As Single
             Dim addfact As Long
-            Dim SleepSecs As Integer
-            Dim DlSl As Integer
+            Dim SleepMs As Integer
+            Dim DiagonalSleepMs As Integer
             Dim x1 As Long, y1 As Long, x2 As Long, y2 As Long
 
             MainFrm.pb_temp.Image = Bron.Image
@@ -903,8 +903,8 @@ Module MainMod
             MainFrm.pb_temp.Location = Bron.Location
             Application.DoEvents()
             MainFrm.pb_temp.Visible = True
-            SleepSecs = 10
-            DlSl = 50
+            SleepMs = 10
+            DiagonalSleepMs = 50
             MainFrm.pb_temp.BringToFront()
             ' Clearing Bron's image makes the pawn seem to lift off its cell while the overlay
             ' moves.
@@ -926,7 +926,7 @@ Module MainMod
                 For xcoord = x1 To x2 Step addfact * slp
                     MainFrm.pb_temp.Location = New Point(xcoord, ycoord)
                     Application.DoEvents()
-                    Threading.Thread.Sleep(SleepSecs)
+                    Threading.Thread.Sleep(SleepMs)
                     MainFrm.pb_temp.BringToFront()
                 Next
                 ' Snaps to the exact destination, since 4 px steps may not land on it.
@@ -946,7 +946,7 @@ Module MainMod
                     xcoord = xcoord + (slp * Math.Abs(addfact))
                     MainFrm.pb_temp.Location = New Point(xcoord, ycoord)
                     Application.DoEvents()
-                    Threading.Thread.Sleep(DlSl)
+                    Threading.Thread.Sleep(DiagonalSleepMs)
                     MainFrm.pb_temp.BringToFront()
                 Next
                 MainFrm.pb_temp.Left = Bestemming.Left
