@@ -97,12 +97,12 @@ Partial Public Class MainFrm
 	Private Sub pb_reset_game_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		Dim msgboxresult As MsgBoxResult
 
-		' The style adds vbOKCancel (1) and vbAbortRetryIgnore (2) to make 3, which is the
-		' Yes/No/Cancel button set. That is why the reply is tested against No and Yes.
+		' The style gives the Yes/No/Cancel button set. That is why the reply is tested against
+		' No and Yes.
 		If GameStage = "Running" Then
 			'back to start
 			msgboxresult = MsgBox("Do you whish to abandon the current game?", vbQuestion _
-										+ vbOKCancel + vbAbortRetryIgnore _
+										+ vbYesNoCancel _
 										, "Reset wanted by User:")
 
 			' Cancel or No keeps the running game, and so does Escape, which returns Cancel. Yes
@@ -558,11 +558,11 @@ Partial Public Class MainFrm
 		If GameStage = "Running" Then
 			'back to start
 			answer = MsgBox("Do you whish to abandon the current game?", vbQuestion _
-										+ vbOKCancel + vbAbortRetryIgnore _
+										+ vbYesNoCancel _
 										, "Game interrupted by User")
 
-			' The button set is Yes/No/Cancel, the same sum as in pb_reset_game_Click. Yes lets
-			' the form close.
+			' The button set is Yes/No/Cancel, the same as in pb_reset_game_Click. Yes lets the
+			' form close.
 			If answer = MsgBoxResult.Ok OrElse answer = MsgBoxResult.Yes Then
 				' Leaving Cancel false lets the close go ahead.
 				e.Cancel = False

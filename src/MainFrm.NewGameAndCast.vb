@@ -9,12 +9,11 @@ Partial Public Class MainFrm
 
     Private Sub NieuwSpel()
         If GameStage = "Running" Then
-            ' OkCancel (1) Or AbortRetryIgnore (2) gives style 3, the Yes/No/Cancel button set, so
-            ' the answer comes back as Yes (6), No (7) or Cancel (2).
-            Select Case MsgBox("Stop current Game?", MsgBoxStyle.Question Or MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore, "User interrupt:")
-                ' Only OK (1) or Yes (6) goes on to stop the running game; any other answer leaves
-                ' it as it was.
-                Case 1, 6
+            ' The Yes/No/Cancel button set answers Yes, No or Cancel.
+            Select Case MsgBox("Stop current Game?", MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "User interrupt:")
+                ' Only OK or Yes goes on to stop the running game; any other answer leaves it as it
+                ' was.
+                Case MsgBoxResult.Ok, MsgBoxResult.Yes
 
                 Case Else
                     'Nothing to do

@@ -29,10 +29,10 @@ Module MainMod
                     ' nothing while it is False.
                     Waiting4Dice = True
                     Select Case PlayerSequence(CurrentPlayer).MyTypeOfPlayer
-                        Case "Human"
+                        Case HumanOpponent
                             Info(PlayerSequence(CurrentPlayer).myAlias & " cast the die.")
                             Log(PlayerSequence(CurrentPlayer).myAlias & " cast the die.")
-                        Case "Computer"
+                        Case ComputerOpponent
                             Info("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " casts the die.")
                             Log("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " casts the die.")
                             PerformClick4ComputerPlayer()
@@ -99,10 +99,10 @@ Module MainMod
             SetCurrentPlayerPawnImage()
 
             Select Case PlayerSequence(CurrentPlayer).MyTypeOfPlayer
-                Case "Human"
+                Case HumanOpponent
                     Info(PlayerSequence(CurrentPlayer).myAlias & " cast the die.")
                     Log(PlayerSequence(CurrentPlayer).myAlias & " cast the die.")
-                Case "Computer"
+                Case ComputerOpponent
                     Info("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " casts the die.")
                     Log("Computer Opponent " & PlayerSequence(CurrentPlayer).myAlias & " casts the die.")
                     ' A computer turn is started by calling the cast button's click handler
@@ -133,7 +133,7 @@ Module MainMod
                 Log(PlayerSequence(0).myAlias & " en " & PlayerSequence(prev).myAlias & " both threw " & PlayerSequence(0).FirstDiceThrow & ".")
                 Log("Trying again to determine order of play.")
                 SetCurrentPlayerPawnImage()
-                If PlayerSequence(CurrentPlayer).MyTypeOfPlayer = "Computer" Then
+                If PlayerSequence(CurrentPlayer).MyTypeOfPlayer = ComputerOpponent Then
                     Info("Computerplayer " & PlayerSequence(CurrentPlayer).myAlias & " throws the Die.")
                     DiceClickBeingProcessed = False
                     Waiting4Dice = True
@@ -179,7 +179,7 @@ Module MainMod
 
                 Next
                 Application.DoEvents()
-                If PlayerSequence(CurrentPlayer).MyTypeOfPlayer = "Computer" Then
+                If PlayerSequence(CurrentPlayer).MyTypeOfPlayer = ComputerOpponent Then
                     Info("Computerplayer" & PlayerSequence(0).myAlias & " casts the Die.")
                     Waiting4Dice = True
                     PerformClick4ComputerPlayer()
@@ -192,11 +192,11 @@ Module MainMod
 
         Else
             Select Case PlayerSequence(CurrentPlayer).MyTypeOfPlayer
-                Case "Human"
+                Case HumanOpponent
                     SetCurrentPlayerPawnImage()
                     Info(PlayerSequence(CurrentPlayer).myAlias & " cast the Die.")
                     Waiting4Dice = True
-                Case "Computer"
+                Case ComputerOpponent
                     SetCurrentPlayerPawnImage()
                     Log("Computer player " & PlayerSequence(CurrentPlayer).myAlias & " throws the Die.")
                     Waiting4Dice = True

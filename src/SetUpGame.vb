@@ -23,7 +23,7 @@ Public Class SetUpGame
             VulWaardenIn()
             ' Every value except 0 selects knocking the opponent off.
             Select Case Init.StrikeAction
-                Case 0
+                Case StrikeTypes.Normal
                     rb_loose_turn.Checked = True
                 Case Else
                     rb_hit_opponent.Checked = True
@@ -34,7 +34,7 @@ Public Class SetUpGame
             cmb_red.SelectedIndex = 0
             cmb_yellow.SelectedIndex = 0
             Select Case Init.StrikeAction
-                Case 0
+                Case StrikeTypes.Normal
                     rb_loose_turn.Checked = True
                 Case Else
                     rb_hit_opponent.Checked = True
@@ -53,19 +53,19 @@ Public Class SetUpGame
                     chk_blue.Checked = True
                     ' Index 0 is "Human" and 1 is "Computer", matching the designer's item order.
                     ' Any type other than "Human" reloads as Computer.
-                    If rec.MyTypeOfPlayer = "Human" Then cmb_blue.SelectedIndex = 0 Else cmb_blue.SelectedIndex = 1
+                    If rec.MyTypeOfPlayer = HumanOpponent Then cmb_blue.SelectedIndex = 0 Else cmb_blue.SelectedIndex = 1
                     txt_alias_blue.Text = rec.myAlias
                 Case "Red"
                     chk_red.Checked = True
-                    If rec.MyTypeOfPlayer = "Human" Then cmb_red.SelectedIndex = 0 Else cmb_red.SelectedIndex = 1
+                    If rec.MyTypeOfPlayer = HumanOpponent Then cmb_red.SelectedIndex = 0 Else cmb_red.SelectedIndex = 1
                     txt_alias_red.Text = rec.myAlias
                 Case "Green"
                     chk_green.Checked = True
-                    If rec.MyTypeOfPlayer = "Human" Then cmb_green.SelectedIndex = 0 Else cmb_green.SelectedIndex = 1
+                    If rec.MyTypeOfPlayer = HumanOpponent Then cmb_green.SelectedIndex = 0 Else cmb_green.SelectedIndex = 1
                     txt_alias_green.Text = rec.myAlias
                 Case "Yellow"
                     chk_yellow.Checked = True
-                    If rec.MyTypeOfPlayer = "Human" Then cmb_yellow.SelectedIndex = 0 Else cmb_yellow.SelectedIndex = 1
+                    If rec.MyTypeOfPlayer = HumanOpponent Then cmb_yellow.SelectedIndex = 0 Else cmb_yellow.SelectedIndex = 1
                     txt_alias_yellow.Text = rec.myAlias
             End Select
         Next
@@ -171,11 +171,11 @@ Public Class SetUpGame
         ' StrikeAction is 0 for losing a turn and 1 for knocking off. It is saved as a string so
         ' that Cancel and later runs can read it back.
         If rb_loose_turn.Checked = True Then
-            Init.StrikeAction = 0
+            Init.StrikeAction = StrikeTypes.Normal
             My.Settings.StrikeAction = "0"
 
         Else
-            Init.StrikeAction = 1
+            Init.StrikeAction = StrikeTypes.Aggressive
             My.Settings.StrikeAction = "1"
         End If
         My.Settings.Save()

@@ -29,7 +29,7 @@ Public Class Settings
 
         Select Case Init.StrikeAction
             ' 0 selects losing the turn; any other value selects knocking the opponent off.
-            Case 0
+            Case StrikeTypes.Normal
                 rb_loose_turn.Checked = True
             Case Else
                 rb_hit_opponent.Checked = True
@@ -52,10 +52,10 @@ Public Class Settings
 
         If rb_loose_turn.Checked = True Then
             My.Settings.StrikeAction = "0"
-            Init.StrikeAction = 0
+            Init.StrikeAction = StrikeTypes.Normal
         Else
             My.Settings.StrikeAction = "1"
-            Init.StrikeAction = 1
+            Init.StrikeAction = StrikeTypes.Aggressive
         End If
         If rb_blink_once.Checked = True Then
             Init.Blink = True
