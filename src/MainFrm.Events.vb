@@ -15,9 +15,7 @@ Partial Public Class MainFrm
 		KeyPreview = True		'Form will receive Keypresses
 		FormisLoading = True    'Forminit in progress 
 
-		' Each date part is written without leading zeros, so month 3 and day 7 become "37" in the
-		' file name.
-		DebugLogFile = IO.Path.Combine(LogDir, "Debugrun_" & Now.Year.ToString & Now.Month.ToString & Now.Day.ToString & Now.Hour.ToString & Now.Minute.ToString & Now.Second.ToString & ".log")
+		DebugLogFile = IO.Path.Combine(LogDir, "Debugrun_" & Now.ToString("yyyyMMddHHmmss") & ".log")
 
 		' CInt throws if the stored StrikeAction text is not a number.
 		StrikeAction = CInt(MainMod.NVL(My.Settings.StrikeAction, "0"))
