@@ -9,7 +9,6 @@ Partial Public Class MainFrm
 
     Private Sub NieuwSpel()
         If GameStage = "Running" Then
-            ' The Yes/No/Cancel button set answers Yes, No or Cancel.
             Select Case MsgBox("Stop current Game?", MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel, "User interrupt:")
                 ' Only OK or Yes goes on to stop the running game; any other answer leaves it as it
                 ' was.
